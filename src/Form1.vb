@@ -85,8 +85,8 @@ Public Class Form1
     End Sub
 
     Private Sub mplusButton_Click(sender As Object, e As EventArgs) Handles mplusButton.Click
-        ' This replaces the memory rather than adding to it.
-        Decimal.TryParse(inputTextBox.Text, m)
+        Decimal.TryParse(inputTextBox.Text, num1)
+        m += num1
     End Sub
 
     Private Sub cubedButton_Click(sender As Object, e As EventArgs) Handles cubedButton.Click
