@@ -68,6 +68,11 @@ Public Class Form1
         inputTextBox.Text = num1 * Math.PI
     End Sub
 
+    Private Sub percentButton_Click(sender As Object, e As EventArgs) Handles percentButton.Click
+        Decimal.TryParse(inputTextBox.Text, num1)
+        inputTextBox.Text = num1 / 100
+    End Sub
+
     Private Sub sinButton_Click(sender As Object, e As EventArgs) Handles sinButton.Click
         Decimal.TryParse(inputTextBox.Text, num1)
         ' Math.Sin takes radians.
