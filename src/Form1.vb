@@ -21,8 +21,8 @@ Public Class Form1
         e.Graphics.DrawString(inputTextBox.Text, Label1.Font, Brushes.Black, Label1.ClientRectangle)
     End Sub
     Private Sub inputTextBox_TextChanged(sender As Object, e As EventArgs) Handles inputTextBox.TextChanged
-        ' Changing the text repaints the label, which redraws the flipped entry.
-        Label1.Text = inputTextBox.Text
+        ' Invalidating the label repaints it, which redraws the flipped entry, also when it is emptied.
+        Label1.Invalidate()
     End Sub
     Private Sub oper_Click(sender As Object, e As EventArgs) Handles addButton.Click, subtractButton.Click, multiplyButton.Click, divideButton.Click
         ' A failed parse, such as an empty entry, leaves num1 at 0.
