@@ -38,18 +38,24 @@ Public Class Form1
     Private Sub calculateButton_Click(sender As Object, e As EventArgs) Handles calculateButton.Click
         Decimal.TryParse(inputTextBox.Text, num2)
         Clear()
-        Select Case oper
-            Case "+"
-                inputTextBox.Text = Decimal.Add(num1, num2)
-            Case "-"
-                inputTextBox.Text = Decimal.Subtract(num1, num2)
-            Case "*"
-                inputTextBox.Text = Decimal.Multiply(num1, num2)
-            Case "/"
-                ' A zero second operand makes Decimal.Divide throw DivideByZeroException.
-                inputTextBox.Text = Decimal.Divide(num1, num2)
-            Case Else
-        End Select
+        Try
+            Select Case oper
+                Case "+"
+                    inputTextBox.Text = Decimal.Add(num1, num2)
+                Case "-"
+                    inputTextBox.Text = Decimal.Subtract(num1, num2)
+                Case "*"
+                    inputTextBox.Text = Decimal.Multiply(num1, num2)
+                Case "/"
+                    inputTextBox.Text = Decimal.Divide(num1, num2)
+                Case Else
+                    ' With no operator chosen yet, "=" gives the entry back.
+                    inputTextBox.Text = num2
+            End Select
+        Catch ex As ArithmeticException
+            ' A zero second operand, or a result beyond Decimal's range, shows the error in place of a result.
+            inputTextBox.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub sqrtButton_Click(sender As Object, e As EventArgs) Handles sqrtButton.Click
@@ -59,7 +65,11 @@ Public Class Form1
 
     Private Sub squaredButton_Click(sender As Object, e As EventArgs) Handles squaredButton.Click
         Decimal.TryParse(inputTextBox.Text, num1)
-        inputTextBox.Text = Decimal.Multiply(num1, num1)
+        Try
+            inputTextBox.Text = Decimal.Multiply(num1, num1)
+        Catch ex As OverflowException
+            inputTextBox.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub piButton_Click(sender As Object, e As EventArgs) Handles piButton.Click
@@ -96,7 +106,11 @@ Public Class Form1
 
     Private Sub cubedButton_Click(sender As Object, e As EventArgs) Handles cubedButton.Click
         Decimal.TryParse(inputTextBox.Text, num1)
-        inputTextBox.Text = num1 * num1 * num1
+        Try
+            inputTextBox.Text = num1 * num1 * num1
+        Catch ex As OverflowException
+            inputTextBox.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub mRButton_Click(sender As Object, e As EventArgs) Handles mRButton.Click

@@ -121,6 +121,8 @@ Public Class Form1Tests
             Assert.Equal("4", Press(form, "negativeButton", "addButton", "fourButton", "calculateButton"))
             Assert.Equal("0", Press(form, "clearButton", "fourButton", "multiplyButton", "calculateButton"))
             Assert.Equal("0", Press(form, "clearButton", "squaredButton"))
+            ' An empty second number divides by zero: the error shows in the entry, the form lives on.
+            Assert.Equal(New DivideByZeroException().Message, Press(form, "clearButton", "fourButton", "divideButton", "calculateButton"))
         End Using
     End Sub
 End Class
