@@ -4,7 +4,7 @@ Public Class Form1
     Dim oper As String
     Dim m As Decimal
 
-    Private Sub negativeButton_Click(sender As Object, e As EventArgs) Handles decimalButton.Click, zeroButton.Click, oneButton.Click, twoButton.Click, threeButton.Click, fourButton.Click, fiveButton.Click, sixButton.Click, sevenButton.Click, eightButton.Click, nineButton.Click, negativeButton.Click
+    Private Sub numberButton_Click(sender As Object, e As EventArgs) Handles decimalButton.Click, zeroButton.Click, oneButton.Click, twoButton.Click, threeButton.Click, fourButton.Click, fiveButton.Click, sixButton.Click, sevenButton.Click, eightButton.Click, nineButton.Click, negativeButton.Click
         inputTextBox.Text += sender.text
     End Sub
     Private Sub clearButton_Click(sender As Object, e As EventArgs) Handles clearButton.Click
